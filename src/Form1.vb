@@ -1,0 +1,20 @@
+Partial Public Class Form1
+
+    Private Sub DX_Key_Press(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+        ' Chr of a Keys value is the uppercase letter, so these cases match only uppercase typed
+        ' characters.
+        Select Case e.KeyChar
+            Case Chr(Keys.W)
+
+            Case Chr(Keys.S)
+
+            Case Chr(Keys.A)
+
+            Case Chr(Keys.D)
+
+        End Select
+    End Sub
+    Private Sub DX_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+
+    End Sub
+End Class
