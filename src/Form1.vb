@@ -1,9 +1,7 @@
 Partial Public Class Form1
 
     Private Sub DX_Key_Press(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
-        ' Chr of a Keys value is the uppercase letter, so these cases match only uppercase typed
-        ' characters.
-        Select Case e.KeyChar
+        Select Case Char.ToUpper(e.KeyChar)
             Case Chr(Keys.W)
 
             Case Chr(Keys.S)
