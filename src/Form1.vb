@@ -1,6 +1,6 @@
 Partial Public Class Form1
 
-    Private Sub DX_Key_Press(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub Form1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         Select Case Char.ToUpper(e.KeyChar)
             Case Chr(Keys.W)
 
@@ -12,7 +12,7 @@ Partial Public Class Form1
 
         End Select
     End Sub
-    Private Sub DX_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub Form1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
 
     End Sub
 End Class
